@@ -40,7 +40,7 @@ Partial Public Class TaEm
     Friend WithEvents regNamenW As System.Windows.Forms.TextBox
     Friend WithEvents regVornamenW As System.Windows.Forms.TextBox
     Friend WithEvents regFirmaW As System.Windows.Forms.TextBox
-    Friend WithEvents regPzlW As System.Windows.Forms.TextBox
+    Friend WithEvents regPlzW As System.Windows.Forms.TextBox
     Friend WithEvents regEmailW As System.Windows.Forms.TextBox
     Friend WithEvents regOrtW As System.Windows.Forms.TextBox
     Friend WithEvents regLandW As System.Windows.Forms.TextBox

@@ -51,7 +51,7 @@ Partial Public Class TaEm
         Me.regNamenW = New System.Windows.Forms.TextBox()
         Me.regVornamenW = New System.Windows.Forms.TextBox()
         Me.regFirmaW = New System.Windows.Forms.TextBox()
-        Me.regPzlW = New System.Windows.Forms.TextBox()
+        Me.regPlzW = New System.Windows.Forms.TextBox()
         Me.regEmailW = New System.Windows.Forms.TextBox()
         Me.regOrtW = New System.Windows.Forms.TextBox()
         Me.regLandW = New System.Windows.Forms.TextBox()
@@ -311,7 +311,7 @@ Partial Public Class TaEm
         Me.TabRegPanel.Controls.Add(Me.regNamenW)
         Me.TabRegPanel.Controls.Add(Me.regVornamenW)
         Me.TabRegPanel.Controls.Add(Me.regFirmaW)
-        Me.TabRegPanel.Controls.Add(Me.regPzlW)
+        Me.TabRegPanel.Controls.Add(Me.regPlzW)
         Me.TabRegPanel.Controls.Add(Me.regEmailW)
         Me.TabRegPanel.Controls.Add(Me.regOrtW)
         Me.TabRegPanel.Controls.Add(Me.regLandW)
@@ -438,11 +438,11 @@ Partial Public Class TaEm
         Me.regFirmaW.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.regFirmaW.Name = "regFirmaW"
         '
-        'regPzlW
+        'regPlzW
         '
-        resources.ApplyResources(Me.regPzlW, "regPzlW")
-        Me.regPzlW.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.regPzlW.Name = "regPzlW"
+        resources.ApplyResources(Me.regPlzW, "regPlzW")
+        Me.regPlzW.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.regPlzW.Name = "regPlzW"
         '
         'regEmailW
         '
