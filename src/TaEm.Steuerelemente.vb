@@ -58,7 +58,7 @@ Partial Public Class TaEm
     Friend WithEvents regEmailT As System.Windows.Forms.Label
     Friend WithEvents regLandT As System.Windows.Forms.Label
     Friend WithEvents tabVorlagen As System.Windows.Forms.TabPage
-    Friend WithEvents mnuÖffnenEdior As System.Windows.Forms.Button
+    Friend WithEvents mnuÖffnenEditor As System.Windows.Forms.Button
     Friend WithEvents HilfeVor As System.Windows.Forms.Button
     Friend WithEvents mnuStartPrüfen As System.Windows.Forms.CheckBox
     Friend WithEvents mnuLöschen As System.Windows.Forms.Button

@@ -69,7 +69,7 @@ Partial Public Class TaEm
         Me.regEmailT = New System.Windows.Forms.Label()
         Me.regLandT = New System.Windows.Forms.Label()
         Me.tabVorlagen = New System.Windows.Forms.TabPage()
-        Me.mnuÖffnenEdior = New System.Windows.Forms.Button()
+        Me.mnuÖffnenEditor = New System.Windows.Forms.Button()
         Me.HilfeVor = New System.Windows.Forms.Button()
         Me.mnuStartPrüfen = New System.Windows.Forms.CheckBox()
         Me.mnuLöschen = New System.Windows.Forms.Button()
@@ -543,7 +543,7 @@ Partial Public Class TaEm
         'tabVorlagen
         '
         Me.tabVorlagen.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(225, Byte), Integer))
-        Me.tabVorlagen.Controls.Add(Me.mnuÖffnenEdior)
+        Me.tabVorlagen.Controls.Add(Me.mnuÖffnenEditor)
         Me.tabVorlagen.Controls.Add(Me.HilfeVor)
         Me.tabVorlagen.Controls.Add(Me.mnuStartPrüfen)
         Me.tabVorlagen.Controls.Add(Me.mnuLöschen)
@@ -555,14 +555,14 @@ Partial Public Class TaEm
         resources.ApplyResources(Me.tabVorlagen, "tabVorlagen")
         Me.tabVorlagen.Name = "tabVorlagen"
         '
-        'mnuÖffnenEdior
+        'mnuÖffnenEditor
         '
-        resources.ApplyResources(Me.mnuÖffnenEdior, "mnuÖffnenEdior")
-        Me.mnuÖffnenEdior.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
-        Me.mnuÖffnenEdior.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.mnuÖffnenEdior.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.mnuÖffnenEdior.Name = "mnuÖffnenEdior"
-        Me.mnuÖffnenEdior.UseVisualStyleBackColor = False
+        resources.ApplyResources(Me.mnuÖffnenEditor, "mnuÖffnenEditor")
+        Me.mnuÖffnenEditor.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.mnuÖffnenEditor.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.mnuÖffnenEditor.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.mnuÖffnenEditor.Name = "mnuÖffnenEditor"
+        Me.mnuÖffnenEditor.UseVisualStyleBackColor = False
         '
         'HilfeVor
         '
