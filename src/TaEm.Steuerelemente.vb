@@ -66,7 +66,7 @@ Partial Public Class TaEm
     Friend WithEvents mnuListe As System.Windows.Forms.ListBox
     Friend WithEvents mnuPfad As System.Windows.Forms.Button
     Friend WithEvents mnuÖffnen As System.Windows.Forms.Button
-    Friend WithEvents tabProgamm As System.Windows.Forms.TabPage
+    Friend WithEvents tabProgramm As System.Windows.Forms.TabPage
     Friend WithEvents HilfeProgn As System.Windows.Forms.Button
     Friend WithEvents TooltipWahl2 As System.Windows.Forms.RadioButton
     Friend WithEvents BildmarkierungEin As System.Windows.Forms.CheckBox

@@ -77,7 +77,7 @@ Partial Public Class TaEm
         Me.mnuListe = New System.Windows.Forms.ListBox()
         Me.mnuPfad = New System.Windows.Forms.Button()
         Me.mnuÖffnen = New System.Windows.Forms.Button()
-        Me.tabProgamm = New System.Windows.Forms.TabPage()
+        Me.tabProgramm = New System.Windows.Forms.TabPage()
         Me.HilfeProgn = New System.Windows.Forms.Button()
         Me.TooltipWahl2 = New System.Windows.Forms.RadioButton()
         Me.BildmarkierungEin = New System.Windows.Forms.CheckBox()
@@ -123,7 +123,7 @@ Partial Public Class TaEm
         Me.TabReg.SuspendLayout()
         Me.TabRegPanel.SuspendLayout()
         Me.tabVorlagen.SuspendLayout()
-        Me.tabProgamm.SuspendLayout()
+        Me.tabProgramm.SuspendLayout()
         Me.tabSprache.SuspendLayout()
         Me.tabCAD.SuspendLayout()
         Me.TabLISP.SuspendLayout()
@@ -277,7 +277,7 @@ Partial Public Class TaEm
         resources.ApplyResources(Me.Tab, "Tab")
         Me.Tab.Controls.Add(Me.TabReg)
         Me.Tab.Controls.Add(Me.tabVorlagen)
-        Me.Tab.Controls.Add(Me.tabProgamm)
+        Me.Tab.Controls.Add(Me.tabProgramm)
         Me.Tab.Controls.Add(Me.tabSprache)
         Me.Tab.Controls.Add(Me.tabCAD)
         Me.Tab.Controls.Add(Me.TabLISP)
@@ -628,20 +628,20 @@ Partial Public Class TaEm
         Me.mnuÖffnen.Name = "mnuÖffnen"
         Me.mnuÖffnen.UseVisualStyleBackColor = False
         '
-        'tabProgamm
+        'tabProgramm
         '
-        Me.tabProgamm.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(225, Byte), Integer))
-        Me.tabProgamm.Controls.Add(Me.HilfeProgn)
-        Me.tabProgamm.Controls.Add(Me.TooltipWahl2)
-        Me.tabProgamm.Controls.Add(Me.BildmarkierungEin)
-        Me.tabProgamm.Controls.Add(Me.TooltipWahl1)
-        Me.tabProgamm.Controls.Add(Me.BefehlsAnzeigeEin)
-        Me.tabProgamm.Controls.Add(Me.HFarbeWählen)
-        Me.tabProgamm.Controls.Add(Me.BereichsAnzeigeEin)
-        Me.tabProgamm.Controls.Add(Me.TooltipWahl0)
-        Me.tabProgamm.Cursor = System.Windows.Forms.Cursors.Arrow
-        resources.ApplyResources(Me.tabProgamm, "tabProgamm")
-        Me.tabProgamm.Name = "tabProgamm"
+        Me.tabProgramm.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(225, Byte), Integer))
+        Me.tabProgramm.Controls.Add(Me.HilfeProgn)
+        Me.tabProgramm.Controls.Add(Me.TooltipWahl2)
+        Me.tabProgramm.Controls.Add(Me.BildmarkierungEin)
+        Me.tabProgramm.Controls.Add(Me.TooltipWahl1)
+        Me.tabProgramm.Controls.Add(Me.BefehlsAnzeigeEin)
+        Me.tabProgramm.Controls.Add(Me.HFarbeWählen)
+        Me.tabProgramm.Controls.Add(Me.BereichsAnzeigeEin)
+        Me.tabProgramm.Controls.Add(Me.TooltipWahl0)
+        Me.tabProgramm.Cursor = System.Windows.Forms.Cursors.Arrow
+        resources.ApplyResources(Me.tabProgramm, "tabProgramm")
+        Me.tabProgramm.Name = "tabProgramm"
         '
         'HilfeProgn
         '
@@ -973,7 +973,7 @@ Partial Public Class TaEm
         Me.TabRegPanel.ResumeLayout(False)
         Me.TabRegPanel.PerformLayout()
         Me.tabVorlagen.ResumeLayout(False)
-        Me.tabProgamm.ResumeLayout(False)
+        Me.tabProgramm.ResumeLayout(False)
         Me.tabSprache.ResumeLayout(False)
         Me.tabCAD.ResumeLayout(False)
         Me.TabLISP.ResumeLayout(False)
